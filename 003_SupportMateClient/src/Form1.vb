@@ -1,0 +1,31 @@
+Imports SupportMateEntities
+Imports SupportMateClient.SupportMateService
+
+Public Class Form1
+
+    Private Sub MISProblemsBindingNavigatorSaveItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MISProblemsBindingNavigatorSaveItem.Click
+        Me.Validate()
+        ' Commits the row still being edited into the dataset; otherwise that last change is not
+        ' sent.
+        Me.MISProblemsBindingSource.EndEdit()
+        Dim serv As New ServiceClient
+        Dim res As MISProblemsDataSet
+        res = MISProblemsDataSet
+        If Not res Is Nothing Then
+            If serv.SaveAllMISproBlems(res) = True Then
+                MsgBox("saved")
+            Else
+                MsgBox("Error Saving Record ")
+            End If
+        End If
+
+
+    End Sub
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim serv As New ServiceClient
+        ' Merged into the form's dataset rather than replacing it, so the grid binding stays
+        ' attached.
+        MISProblemsDataSet.Merge(serv.GetAllMISproBlems())
+    End Sub
+End Class
