@@ -247,7 +247,7 @@ Namespace SupportDeskDataSetTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Private Sub InitConnection()
             Me._connection = New Global.System.Data.SqlClient.SqlConnection()
-            Me._connection.ConnectionString = Global.SupportMateEntities.My.MySettings.Default.SupportDeskConnectionString
+            Me._connection.ConnectionString = Global.My.MySettings.Default.SupportDeskConnectionString
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
