@@ -24,7 +24,7 @@ Partial Class Form1
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
-        Me.MISProblemsDataSet = New SupportMateEntities.MISProblemsDataSet()
+        Me.MISProblemsDataSet = New SupportMateEntities.SupportDeskDataSet()
         Me.MISProblemsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.MISProblemsBindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
         Me.BindingNavigatorMoveFirstItem = New System.Windows.Forms.ToolStripButton()
@@ -277,7 +277,7 @@ Partial Class Form1
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents MISProblemsDataSet As SupportMateEntities.MISProblemsDataSet
+    Friend WithEvents MISProblemsDataSet As SupportMateEntities.SupportDeskDataSet
     Friend WithEvents MISProblemsBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents MISProblemsBindingNavigator As System.Windows.Forms.BindingNavigator
     Friend WithEvents BindingNavigatorAddNewItem As System.Windows.Forms.ToolStripButton

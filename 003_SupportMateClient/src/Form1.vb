@@ -9,10 +9,12 @@ Public Class Form1
         ' sent.
         Me.MISProblemsBindingSource.EndEdit()
         Dim serv As New ServiceClient
-        Dim res As MISProblemsDataSet
+        Dim res As SupportDeskDataSet
         res = MISProblemsDataSet
         If Not res Is Nothing Then
             If serv.SaveAllMISproBlems(res) = True Then
+                ' The service saved a copy: reload, so the grid holds what the database holds.
+                Form1_Load(sender, e)
                 MsgBox("saved")
             Else
                 MsgBox("Error Saving Record ")
@@ -25,7 +27,11 @@ Public Class Form1
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim serv As New ServiceClient
         ' Merged into the form's dataset rather than replacing it, so the grid binding stays
-        ' attached.
+        ' attached; the grid is taken off it meanwhile, as Mono's grid shows only its new-row
+        ' line after the reset.
+        MISProblemsDataGridView.DataSource = Nothing
+        MISProblemsDataSet.Clear()
         MISProblemsDataSet.Merge(serv.GetAllMISproBlems())
+        MISProblemsDataGridView.DataSource = MISProblemsBindingSource
     End Sub
 End Class
