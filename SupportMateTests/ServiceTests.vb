@@ -8,7 +8,7 @@ Public Class ServiceTests
 
     Private Function InsertProblem(details As String) As Integer
         adapter.Insert(2, 3, Nothing, details, New Date(2026, 1, 2, 3, 4, 5), Nothing, Nothing, 1, Nothing, Nothing)
-        Return adapter.GetData().Single(Function(r) r.ProbDetails = details).ProbID
+        Return adapter.GetData().Single(Function(r) r.Field(Of String)("ProbDetails") = details).ProbID
     End Function
 
     <Fact>
@@ -35,7 +35,7 @@ Public Class ServiceTests
         Dim table = adapter.GetData()
         Assert.Equal("changed", table.FindByProbID(changedId).Remarks)
         Assert.Null(table.FindByProbID(deletedId))
-        Assert.Equal("new", table.Single(Function(r) r.ProbDetails = details).Remarks)
+        Assert.Equal("new", table.Single(Function(r) r.Field(Of String)("ProbDetails") = details).Remarks)
     End Sub
 
     <Fact>

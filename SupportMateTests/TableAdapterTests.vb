@@ -40,7 +40,7 @@ Public Class TableAdapterTests
     Public Sub InsertUpdateAndDeleteWithColumnValues()
         Dim details = "by values " & Guid.NewGuid().ToString()
         Assert.Equal(1, adapter.Insert(1, Nothing, 3, details, started, Nothing, "none", 4, 5, Nothing))
-        Dim id = adapter.GetData().Single(Function(r) r.ProbDetails = details).ProbID
+        Dim id = adapter.GetData().Single(Function(r) r.Field(Of String)("ProbDetails") = details).ProbID
 
         Assert.Equal(1, adapter.Update(1, Nothing, 3, details, started, Nothing, "fixed", 4, 5, Nothing,
                                        id, 1, Nothing, 3, details, started, Nothing, "none", 4, 5, Nothing))

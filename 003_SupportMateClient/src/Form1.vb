@@ -13,9 +13,9 @@ Public Class Form1
         res = MISProblemsDataSet
         If Not res Is Nothing Then
             If serv.SaveAllMISproBlems(res) = True Then
+                MsgBox("saved")
                 ' The service saved a copy: reload, so the grid holds what the database holds.
                 Form1_Load(sender, e)
-                MsgBox("saved")
             Else
                 MsgBox("Error Saving Record ")
             End If
@@ -27,11 +27,11 @@ Public Class Form1
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim serv As New ServiceClient
         ' Merged into the form's dataset rather than replacing it, so the grid binding stays
-        ' attached; the grid is taken off it meanwhile, as Mono's grid shows only its new-row
-        ' line after the reset.
-        MISProblemsDataGridView.DataSource = Nothing
+        ' attached; the grid's new-row line is off meanwhile, or Mono's grid moves into it as the
+        ' rows arrive, adds a blank row and shows only that line.
+        MISProblemsDataGridView.AllowUserToAddRows = False
         MISProblemsDataSet.Clear()
         MISProblemsDataSet.Merge(serv.GetAllMISproBlems())
-        MISProblemsDataGridView.DataSource = MISProblemsBindingSource
+        MISProblemsDataGridView.AllowUserToAddRows = True
     End Sub
 End Class

@@ -1,0 +1,93 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports SupportMateClient
+
+' Through Form1 as the program starts it, against the host and the stand-in.
+<Collection("Servers")>
+Public Class ClientTests
+    Private ReadOnly adapter As New MISProblemsTableAdapter
+
+    Private Function InsertProblem(details As String) As Integer
+        adapter.Insert(Nothing, 1, Nothing, details, Nothing, Nothing, Nothing, 2, Nothing, Nothing)
+        Return adapter.GetData().Single(Function(r) r.Field(Of String)("ProbDetails") = details).ProbID
+    End Function
+
+    Private Shared Function OpenForm() As Form1
+        Dim form As New Form1
+        form.Show()
+        Application.DoEvents()
+        Return form
+    End Function
+
+    Private Shared Sub Edit(form As Form1, id As Integer, column As String, value As Object)
+        form.MISProblemsBindingSource.Position = form.MISProblemsBindingSource.Find("ProbID", id)
+        CType(form.MISProblemsBindingSource.Current, DataRowView)(column) = value
+    End Sub
+
+    ' Presses Save and closes the message box that it opens, answering the box's text.
+    Private Shared Function PressSave(form As Form1) As String
+        Dim message As String = Nothing
+        Using timer As New Timer With {.Interval = 100}
+            AddHandler timer.Tick, Sub()
+                                       For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot form).ToList()
+                                           message = CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box))
+                                           box.Close()
+                                       Next
+                                   End Sub
+            timer.Start()
+            form.MISProblemsBindingNavigatorSaveItem.PerformClick()
+        End Using
+        Return message
+    End Function
+
+    <Fact>
+    Public Sub LoadShowsEveryProblemInTheGrid()
+        InsertProblem("shown " & Guid.NewGuid().ToString())
+        Using form = OpenForm()
+            Dim shown = form.MISProblemsDataGridView.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CInt(r.Cells(0).Value))
+            Assert.Equal(adapter.GetData().Select(Function(r) r.ProbID), shown)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SaveWritesTheFormsChangesAndSaysSavedAgainAfterMoreEdits()
+        Dim deletedId = InsertProblem("delete " & Guid.NewGuid().ToString())
+        Dim changedId = InsertProblem("change " & Guid.NewGuid().ToString())
+        Dim details = "added " & Guid.NewGuid().ToString()
+        Using form = OpenForm()
+            form.BindingNavigatorAddNewItem.PerformClick()
+            CType(form.MISProblemsBindingSource.Current, DataRowView)("ProbDetails") = details
+            Edit(form, changedId, "Remarks", "changed")
+            form.MISProblemsBindingSource.Position = form.MISProblemsBindingSource.Find("ProbID", deletedId)
+            form.BindingNavigatorDeleteItem.PerformClick()
+            Assert.Equal("saved", PressSave(form))
+
+            Dim table = adapter.GetData()
+            Assert.Equal("changed", table.FindByProbID(changedId).Remarks)
+            Assert.Null(table.FindByProbID(deletedId))
+            Dim addedId = table.Single(Function(r) r.Field(Of String)("ProbDetails") = details).ProbID
+            Assert.NotNull(form.MISProblemsDataSet.MISProblems.FindByProbID(addedId))
+
+            Edit(form, addedId, "Remarks", "again")
+            Edit(form, changedId, "Remarks", "changed again")
+            Assert.Equal("saved", PressSave(form))
+            table = adapter.GetData()
+            Assert.Equal("again", table.Single(Function(r) r.Field(Of String)("ProbDetails") = details).Remarks)
+            Assert.Equal("changed again", table.FindByProbID(changedId).Remarks)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SaveOfARowChangedMeanwhileSaysErrorSavingRecord()
+        Dim id = InsertProblem("conflict " & Guid.NewGuid().ToString())
+        Using form = OpenForm()
+            Dim theirs = adapter.GetData()
+            theirs.FindByProbID(id).Remarks = "theirs"
+            adapter.Update(theirs)
+
+            Edit(form, id, "Remarks", "mine")
+            Assert.Equal("Error Saving Record ", PressSave(form))
+        End Using
+        Assert.Equal("theirs", adapter.GetData().FindByProbID(id).Remarks)
+    End Sub
+End Class
