@@ -27,11 +27,11 @@ Public Class Form1
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim serv As New ServiceClient
         ' Merged into the form's dataset rather than replacing it, so the grid binding stays
-        ' attached; the grid's new-row line is off meanwhile, or Mono's grid moves into it as the
-        ' rows arrive, adds a blank row and shows only that line.
-        MISProblemsDataGridView.AllowUserToAddRows = False
+        ' attached; the grid is taken off it meanwhile, or Mono's grid moves into its new-row line
+        ' as the rows arrive, adds a blank row and shows only that line.
+        MISProblemsDataGridView.DataSource = Nothing
         MISProblemsDataSet.Clear()
         MISProblemsDataSet.Merge(serv.GetAllMISproBlems())
-        MISProblemsDataGridView.AllowUserToAddRows = True
+        MISProblemsDataGridView.DataSource = MISProblemsBindingSource
     End Sub
 End Class
