@@ -7,11 +7,6 @@ Imports SupportMateClient
 Public Class ClientTests
     Private ReadOnly adapter As New MISProblemsTableAdapter
 
-    Private Function InsertProblem(details As String) As Integer
-        adapter.Insert(Nothing, 1, Nothing, details, Nothing, Nothing, Nothing, 2, Nothing, Nothing)
-        Return adapter.GetData().Single(Function(r) r.Field(Of String)("ProbDetails") = details).ProbID
-    End Function
-
     Private Shared Function OpenForm() As Form1
         Dim form As New Form1
         form.Show()
@@ -42,7 +37,7 @@ Public Class ClientTests
 
     <Fact>
     Public Sub LoadShowsEveryProblemInTheGrid()
-        InsertProblem("shown " & Guid.NewGuid().ToString())
+        Servers.InsertProblem("shown " & Guid.NewGuid().ToString())
         Using form = OpenForm()
             Dim shown = form.MISProblemsDataGridView.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CInt(r.Cells(0).Value))
             Assert.Equal(adapter.GetData().Select(Function(r) r.ProbID), shown)
@@ -51,8 +46,8 @@ Public Class ClientTests
 
     <Fact>
     Public Sub SaveWritesTheFormsChangesAndSaysSavedAgainAfterMoreEdits()
-        Dim deletedId = InsertProblem("delete " & Guid.NewGuid().ToString())
-        Dim changedId = InsertProblem("change " & Guid.NewGuid().ToString())
+        Dim deletedId = Servers.InsertProblem("delete " & Guid.NewGuid().ToString())
+        Dim changedId = Servers.InsertProblem("change " & Guid.NewGuid().ToString())
         Dim details = "added " & Guid.NewGuid().ToString()
         Using form = OpenForm()
             form.BindingNavigatorAddNewItem.PerformClick()
@@ -79,7 +74,7 @@ Public Class ClientTests
 
     <Fact>
     Public Sub SaveOfARowChangedMeanwhileSaysErrorSavingRecord()
-        Dim id = InsertProblem("conflict " & Guid.NewGuid().ToString())
+        Dim id = Servers.InsertProblem("conflict " & Guid.NewGuid().ToString())
         Using form = OpenForm()
             Dim theirs = adapter.GetData()
             theirs.FindByProbID(id).Remarks = "theirs"

@@ -18,6 +18,13 @@ Public Class Servers
         Global.My.MySettings.Default("SupportDeskConnectionString") = "Data Source=127.0.0.1,14330;Initial Catalog=SupportDesk;User ID=supportmate;Password=supportmate"
     End Sub
 
+    ' Inserts a problem through the table adapter, answering the ProbID that the database gave it.
+    Public Shared Function InsertProblem(details As String) As Integer
+        Dim adapter As New MISProblemsTableAdapter
+        adapter.Insert(2, 3, Nothing, details, New Date(2026, 1, 2, 3, 4, 5), Nothing, Nothing, 1, Nothing, Nothing)
+        Return adapter.GetData().Single(Function(r) r.Field(Of String)("ProbDetails") = details).ProbID
+    End Function
+
     Private Sub Start(port As Integer, program As String, arguments As String)
         If Listening(port) Then Return
         started.Add(Process.Start(New ProcessStartInfo(program, arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True}))

@@ -6,14 +6,9 @@ Public Class ServiceTests
     Private ReadOnly adapter As New MISProblemsTableAdapter
     Private ReadOnly service As New ServiceClient
 
-    Private Function InsertProblem(details As String) As Integer
-        adapter.Insert(2, 3, Nothing, details, New Date(2026, 1, 2, 3, 4, 5), Nothing, Nothing, 1, Nothing, Nothing)
-        Return adapter.GetData().Single(Function(r) r.Field(Of String)("ProbDetails") = details).ProbID
-    End Function
-
     <Fact>
     Public Sub GetAllReturnsTheDatabaseRows()
-        Dim id = InsertProblem("get " & Guid.NewGuid().ToString())
+        Dim id = Servers.InsertProblem("get " & Guid.NewGuid().ToString())
         Dim ds = service.GetAllMISproBlems()
         Assert.Equal(adapter.GetData().Select(Function(r) r.ProbID).OrderBy(Function(i) i), ds.MISProblems.Select(Function(r) r.ProbID).OrderBy(Function(i) i))
         Dim row = ds.MISProblems.FindByProbID(id)
@@ -23,8 +18,8 @@ Public Class ServiceTests
 
     <Fact>
     Public Sub SaveAllWritesAddedChangedAndDeletedRows()
-        Dim changedId = InsertProblem("change " & Guid.NewGuid().ToString())
-        Dim deletedId = InsertProblem("delete " & Guid.NewGuid().ToString())
+        Dim changedId = Servers.InsertProblem("change " & Guid.NewGuid().ToString())
+        Dim deletedId = Servers.InsertProblem("delete " & Guid.NewGuid().ToString())
         Dim ds = service.GetAllMISproBlems()
         ds.MISProblems.FindByProbID(changedId).Remarks = "changed"
         ds.MISProblems.FindByProbID(deletedId).Delete()
@@ -40,7 +35,7 @@ Public Class ServiceTests
 
     <Fact>
     Public Sub SaveAllOfARowChangedMeanwhileAnswersFalse()
-        Dim id = InsertProblem("conflict " & Guid.NewGuid().ToString())
+        Dim id = Servers.InsertProblem("conflict " & Guid.NewGuid().ToString())
         Dim ds = service.GetAllMISproBlems()
         Dim theirs = adapter.GetData()
         theirs.FindByProbID(id).Remarks = "theirs"
