@@ -85,4 +85,51 @@ Public Class ClientTests
         End Using
         Assert.Equal("theirs", adapter.GetData().FindByProbID(id).Remarks)
     End Sub
+
+    ' Mono does not implement ContainerControl.Validate: the value still in the grid's editing
+    ' control is sent only if Save commits the grid's edit itself.
+    <Fact>
+    Public Sub SaveSendsTheValueStillBeingTypedInACell()
+        Dim id = Servers.InsertProblem("typed " & Guid.NewGuid().ToString())
+        Using form = OpenForm()
+            Dim grid = form.MISProblemsDataGridView
+            grid.CurrentCell = grid.Rows(form.MISProblemsBindingSource.Find("ProbID", id)).Cells("DataGridViewTextBoxColumn11")
+            grid.BeginEdit(True)
+            grid.EditingControl.Text = "typed"
+            Assert.Equal("saved", PressSave(form))
+        End Using
+        Assert.Equal("typed", adapter.GetData().FindByProbID(id).Remarks)
+    End Sub
+
+    ' Rows come from the navigator's Add alone; under Mono the grid's new-row line ends the client
+    ' or adds blank rows that Save inserts.
+    <Fact>
+    Public Sub AddOnAnEmptyGridThenSaveSavesTheRow()
+        Dim everything = adapter.GetData()
+        For Each row In everything.ToList()
+            row.Delete()
+        Next
+        adapter.Update(everything)
+        Dim details = "first " & Guid.NewGuid().ToString()
+        Using form = OpenForm()
+            form.BindingNavigatorAddNewItem.PerformClick()
+            CType(form.MISProblemsBindingSource.Current, DataRowView)("ProbDetails") = details
+            Assert.Equal("saved", PressSave(form))
+            Assert.Equal(1, form.MISProblemsDataGridView.Rows.Count)
+        End Using
+        Assert.Equal({details}, adapter.GetData().Select(Function(r) r.Field(Of String)("ProbDetails")))
+    End Sub
+
+    <Fact>
+    Public Sub DeletingTheLastRowThenSaveLeavesNoBlankRow()
+        Dim id = Servers.InsertProblem("last " & Guid.NewGuid().ToString())
+        Dim others = adapter.GetData().Select(Function(r) r.ProbID).Where(Function(i) i <> id).ToList()
+        Using form = OpenForm()
+            form.MISProblemsBindingSource.MoveLast()
+            Assert.Equal(id, CType(form.MISProblemsBindingSource.Current, DataRowView)("ProbID"))
+            form.BindingNavigatorDeleteItem.PerformClick()
+            Assert.Equal("saved", PressSave(form))
+        End Using
+        Assert.Equal(others, adapter.GetData().Select(Function(r) r.ProbID))
+    End Sub
 End Class

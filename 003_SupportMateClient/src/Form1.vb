@@ -7,6 +7,7 @@ Public Class Form1
         Me.Validate()
         ' Commits the row still being edited into the dataset; otherwise that last change is not
         ' sent.
+        Me.MISProblemsDataGridView.EndEdit()
         Me.MISProblemsBindingSource.EndEdit()
         Dim serv As New ServiceClient
         Dim res As SupportDeskDataSet
