@@ -28,11 +28,8 @@ Public Class Form1
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim serv As New ServiceClient
         ' Merged into the form's dataset rather than replacing it, so the grid binding stays
-        ' attached; the grid is taken off it meanwhile, or Mono's grid moves into its new-row line
-        ' as the rows arrive, adds a blank row and shows only that line.
-        MISProblemsDataGridView.DataSource = Nothing
+        ' attached.
         MISProblemsDataSet.Clear()
         MISProblemsDataSet.Merge(serv.GetAllMISproBlems())
-        MISProblemsDataGridView.DataSource = MISProblemsBindingSource
     End Sub
 End Class
