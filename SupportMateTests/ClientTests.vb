@@ -39,7 +39,7 @@ Public Class ClientTests
     Public Sub LoadShowsEveryProblemInTheGrid()
         Servers.InsertProblem("shown " & Guid.NewGuid().ToString())
         Using form = OpenForm()
-            Dim shown = form.MISProblemsDataGridView.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CInt(r.Cells(0).Value))
+            Dim shown = form.MISProblemsDataGridView.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CInt(r.Cells(0).Value))
             Assert.Equal(adapter.GetData().Select(Function(r) r.ProbID), shown)
         End Using
     End Sub
