@@ -21,6 +21,7 @@ Public Class Form1
                 MsgBox("Error Saving Record ")
             End If
         End If
+        serv.Close()
 
 
     End Sub
@@ -31,5 +32,6 @@ Public Class Form1
         ' attached.
         MISProblemsDataSet.Clear()
         MISProblemsDataSet.Merge(serv.GetAllMISproBlems())
+        serv.Close()
     End Sub
 End Class
