@@ -14,7 +14,7 @@ Public Class Servers
         Dim configuration = Path.GetFileName(Path.GetDirectoryName(bin))
         Dim root = Path.GetFullPath(Path.Combine(bin, "..", "..", "..", ".."))
         Start(14330, "dotnet", """" & Path.Combine(root, "stubs", "SqlServerStandIn", "bin", configuration, "net10.0", "SqlServerStandIn.dll") & """ 14330 """ & database & """")
-        Start(8733, "mono", """" & Path.Combine(root, "004_SupportMateService", "src", "bin", configuration, "net48", "SupportMateService.exe") & """")
+        Start(8733, "mono", """" & Path.Combine(root, "SupportMateService", "bin", configuration, "net48", "SupportMateService.exe") & """")
         Global.My.MySettings.Default("SupportDeskConnectionString") = "Data Source=127.0.0.1,14330;Initial Catalog=SupportDesk;User ID=supportmate;Password=supportmate"
     End Sub
 
