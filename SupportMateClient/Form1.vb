@@ -10,10 +10,8 @@ Public Class Form1
         Me.MISProblemsDataGridView.EndEdit()
         Me.MISProblemsBindingSource.EndEdit()
         Dim serv As New ServiceClient
-        Dim res As SupportDeskDataSet
-        res = MISProblemsDataSet
-        If Not res Is Nothing Then
-            If serv.SaveAllMISproBlems(res) = True Then
+        If Not MISProblemsDataSet Is Nothing Then
+            If serv.SaveAllMISproBlems(MISProblemsDataSet) = True Then
                 MsgBox("saved")
                 ' The service saved a copy: reload, so the grid holds what the database holds.
                 Form1_Load(sender, e)
